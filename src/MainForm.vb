@@ -1,0 +1,89 @@
+Public Class MainForm
+
+    Dim Resulter As String
+    ''' <summary>
+    ''' Stays 0 until TimerWait first ticks, after 3000 ms; the ValueChanged handlers do nothing
+    ''' before then.
+    ''' </summary>
+    Dim starter As Integer = 0
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TimerWait.Start()
+    End Sub
+
+    Private Sub TimerWait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerWait.Tick
+        TimerWait.Stop()
+        starter = -1
+    End Sub
+
+    Private Sub btnOpenPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenPicture.Click
+        Dim FileMe As String = IO.Path.GetDirectoryName(pbMain.ImageLocation)
+        If My.Computer.FileSystem.DirectoryExists(FileMe) Then
+            ofdPhoto.InitialDirectory = FileMe
+        Else
+            ofdPhoto.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyPictures
+        End If
+        If ofdPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If My.Computer.FileSystem.FileExists(ofdPhoto.FileName) Then
+                pbMain.ImageLocation = ofdPhoto.FileName
+            End If
+        End If
+    End Sub
+
+    Private Sub pbMain_LoadCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles pbMain.LoadCompleted
+        txtResolution.Text = pbMain.Image.Width & "x" & pbMain.Image.Height
+        ' Kept as text, e.g. 800 / 600 gives 1.333..., and turned back into a number by CDec on
+        ' Calculate.
+        Resulter = Val(pbMain.Image.Width) / Val(pbMain.Image.Height)
+    End Sub
+
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        ' With three decimal places the control rounds the ratio, and its Text is what
+        ' SetResolution matches.
+        Dim LabelY As New NumericUpDown
+        With LabelY
+            .DecimalPlaces = 3
+        End With
+        With LabelY
+            .Value = CDec(Resulter)
+            txtAspect.Text = .Text.Replace(",", ".") + ":1"
+            SetResolution(.Text)
+        End With
+    End Sub
+
+    Private Sub Num1Custom_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Num1Custom.ValueChanged
+        ' Skips recalculation while starter is 0, as when the designer sets the 800 and 600 start
+        ' values.
+        If starter = -1 Then
+            ' Num2Custom has a minimum of 1, so this never divides by zero; 800 / 600 gives 1.333.
+            NumResult.Value = Val(Num1Custom.Value) / Val(Num2Custom.Value)
+            SetResolution(NumResult.Text)
+        End If
+    End Sub
+
+    Private Sub Num2Custom_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Num2Custom.ValueChanged
+        If starter = -1 Then
+            NumResult.Value = Val(Num1Custom.Value) / Val(Num2Custom.Value)
+            SetResolution(NumResult.Text)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The cases use a comma as the decimal separator, so they match only text formatted that way.
+    ''' 16:9 is 1.7778, shown as 1,778. Unmatched values leave txtAspectRatio unchanged.
+    ''' </summary>
+    Sub SetResolution(ByVal aspectCalc As String)
+        Select Case aspectCalc
+            Case "1,333"
+                txtAspectRatio.Text = "4:3"
+            Case "1,778"
+                txtAspectRatio.Text = "16:9"
+            Case "1,779"
+                txtAspectRatio.Text = "16:9"
+            Case Else
+        End Select
+    End Sub
+
+    Private Sub btnTaltaNia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTaltaNia.Click
+        Process.Start("http://www.youtube.com/user/SampleChannel/videos")
+    End Sub
+End Class
