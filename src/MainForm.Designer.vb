@@ -109,6 +109,7 @@ Partial Class MainForm
         Me.txtAspect.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.txtAspect.Name = "txtAspect"
         Me.txtAspect.Size = New System.Drawing.Size(100, 50)
+        Me.txtAspect.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.txtAspect.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripSeparator4
@@ -142,6 +143,7 @@ Partial Class MainForm
         Me.txtResolution.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.txtResolution.Name = "txtResolution"
         Me.txtResolution.Size = New System.Drawing.Size(160, 50)
+        Me.txtResolution.TextBox.MinimumSize = New System.Drawing.Size(160, 0)
         Me.txtResolution.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripSeparator1
