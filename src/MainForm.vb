@@ -68,11 +68,11 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The cases use a comma as the decimal separator, so they match only text formatted that way.
-    ''' 16:9 is 1.7778, shown as 1,778. Unmatched values leave txtAspectRatio unchanged.
+    ''' The cases use a comma as the decimal separator; text with a point is matched the same way.
+    ''' 16:9 is 1.7778, shown as 1,778. Unmatched values leave txtAspectRatio empty.
     ''' </summary>
     Sub SetResolution(ByVal aspectCalc As String)
-        Select Case aspectCalc
+        Select Case aspectCalc.Replace(".", ",")
             Case "1,333"
                 txtAspectRatio.Text = "4:3"
             Case "1,778"
@@ -80,10 +80,16 @@ Public Class MainForm
             Case "1,779"
                 txtAspectRatio.Text = "16:9"
             Case Else
+                txtAspectRatio.Text = ""
         End Select
     End Sub
 
     Private Sub btnTaltaNia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTaltaNia.Click
-        Process.Start("http://www.youtube.com/user/SampleChannel/videos")
+        Try
+            Process.Start("http://www.youtube.com/user/SampleChannel/videos")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono 6.8 finds xdg-open for a URL but never starts it, so start it by name.
+            Process.Start("xdg-open", "http://www.youtube.com/user/SampleChannel/videos")
+        End Try
     End Sub
 End Class
