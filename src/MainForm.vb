@@ -39,11 +39,9 @@ Public Class MainForm
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' With three decimal places the control rounds the ratio, and its Text is what
         ' SetResolution matches.
-        Dim LabelY As New NumericUpDown
-        With LabelY
+        Dim RoundedRatio As New NumericUpDown
+        With RoundedRatio
             .DecimalPlaces = 3
-        End With
-        With LabelY
             .Value = CDec(Resulter)
             txtAspect.Text = .Text.Replace(",", ".") + ":1"
             SetResolution(.Text)
