@@ -16,9 +16,9 @@ Public Class MainForm
     End Sub
 
     Private Sub btnOpenPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenPicture.Click
-        Dim FileMe As String = IO.Path.GetDirectoryName(pbMain.ImageLocation)
-        If My.Computer.FileSystem.DirectoryExists(FileMe) Then
-            ofdPhoto.InitialDirectory = FileMe
+        Dim PictureFolder As String = IO.Path.GetDirectoryName(pbMain.ImageLocation)
+        If My.Computer.FileSystem.DirectoryExists(PictureFolder) Then
+            ofdPhoto.InitialDirectory = PictureFolder
         Else
             ofdPhoto.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyPictures
         End If
