@@ -1,6 +1,6 @@
 Public Class MainForm
 
-    Dim Resulter As String
+    Dim PictureRatio As String
     ''' <summary>
     ''' Stays 0 until TimerWait first ticks, after 3000 ms; the ValueChanged handlers do nothing
     ''' before then.
@@ -33,7 +33,7 @@ Public Class MainForm
         txtResolution.Text = pbMain.Image.Width & "x" & pbMain.Image.Height
         ' Kept as text, e.g. 800 / 600 gives 1.333..., and turned back into a number by CDec on
         ' Calculate.
-        Resulter = Val(pbMain.Image.Width) / Val(pbMain.Image.Height)
+        PictureRatio = Val(pbMain.Image.Width) / Val(pbMain.Image.Height)
     End Sub
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
@@ -42,7 +42,7 @@ Public Class MainForm
         Dim RoundedRatio As New NumericUpDown
         With RoundedRatio
             .DecimalPlaces = 3
-            .Value = CDec(Resulter)
+            .Value = CDec(PictureRatio)
             txtAspect.Text = .Text.Replace(",", ".") + ":1"
             SetResolution(.Text)
         End With
