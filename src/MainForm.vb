@@ -33,7 +33,7 @@ Public Class MainForm
         txtResolution.Text = pbMain.Image.Width & "x" & pbMain.Image.Height
         ' Kept as text, e.g. 800 / 600 gives 1.333..., and turned back into a number by CDec on
         ' Calculate.
-        PictureRatio = Val(pbMain.Image.Width) / Val(pbMain.Image.Height)
+        PictureRatio = pbMain.Image.Width / pbMain.Image.Height
     End Sub
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
