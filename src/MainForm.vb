@@ -38,13 +38,13 @@ Public Class MainForm
 
     Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
         ' With three decimal places the control rounds the ratio, and its Text is what
-        ' SetResolution matches.
+        ' SetAspectRatioName matches.
         Dim RoundedRatio As New NumericUpDown
         With RoundedRatio
             .DecimalPlaces = 3
             .Value = CDec(PictureRatio)
             txtAspect.Text = .Text.Replace(",", ".") + ":1"
-            SetResolution(.Text)
+            SetAspectRatioName(.Text)
         End With
     End Sub
 
@@ -54,14 +54,14 @@ Public Class MainForm
         If starter = -1 Then
             ' Num2Custom has a minimum of 1, so this never divides by zero; 800 / 600 gives 1.333.
             NumResult.Value = Val(Num1Custom.Value) / Val(Num2Custom.Value)
-            SetResolution(NumResult.Text)
+            SetAspectRatioName(NumResult.Text)
         End If
     End Sub
 
     Private Sub Num2Custom_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Num2Custom.ValueChanged
         If starter = -1 Then
             NumResult.Value = Val(Num1Custom.Value) / Val(Num2Custom.Value)
-            SetResolution(NumResult.Text)
+            SetAspectRatioName(NumResult.Text)
         End If
     End Sub
 
@@ -69,8 +69,8 @@ Public Class MainForm
     ''' The cases use a comma as the decimal separator; text with a point is matched the same way.
     ''' 16:9 is 1.7778, shown as 1,778. Unmatched values leave txtAspectRatio empty.
     ''' </summary>
-    Sub SetResolution(ByVal aspectCalc As String)
-        Select Case aspectCalc.Replace(".", ",")
+    Sub SetAspectRatioName(ByVal ratioText As String)
+        Select Case ratioText.Replace(".", ",")
             Case "1,333"
                 txtAspectRatio.Text = "4:3"
             Case "1,778"
